@@ -59,4 +59,24 @@ Public Class MainWindowTests
         Assert.Equal("smtp.ccat.be", Forms.frmLordeNor.lblSMTP.Text)
     End Sub
 
+    'Mono 6.8 has no culture pa-IN: the loop stops there, after the box was cleared.
+    <Fact>
+    Public Sub CultureTestClearsResultsAndStopsAtCultureMonoLacks()
+        Dim dialog = Forms.frmCultureTest
+        Dim failure As System.Globalization.CultureNotFoundException = Nothing
+        AddHandler dialog.Shown, Sub()
+                                     dialog.txtResults.Text = "older text"
+                                     Try
+                                         dialog.cmdRunTest.PerformClick()
+                                     Catch ex As System.Globalization.CultureNotFoundException
+                                         failure = ex
+                                     End Try
+                                     dialog.OK_Button.PerformClick()
+                                 End Sub
+        Forms.frmLordeNor.cmdCultureTest.PerformClick()
+        Assert.NotNull(failure)
+        Assert.Contains("pa-IN", failure.Message)
+        Assert.Equal("", dialog.txtResults.Text)
+    End Sub
+
 End Class
