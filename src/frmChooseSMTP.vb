@@ -14,13 +14,11 @@ Public Class frmChooseSMTP
     End Sub
 
     Private Sub cboSMTPChooser_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSMTPChooser.SelectedIndexChanged
-        Dim Seperators(0) As Char
-        Seperators(0) = ":"c
         Dim words() As String
         ' Headings and the blank entry have no colon, so txtSMTP keeps its text. "Ping:
         ' relay.ping.be" gives "relay.ping.be".
         If (cboSMTPChooser.Text <> "" And cboSMTPChooser.Text.IndexOf(":"c) <> -1) Then
-            words = cboSMTPChooser.Text.Split(Seperators)
+            words = cboSMTPChooser.Text.Split(":"c)
             txtSMTP.Text = words(1).Trim
         End If
     End Sub
